@@ -26,7 +26,7 @@ Public Class DeviceProtocol
         objCom.Open()
         DefPort = True
     End Function
-    Private ReadOnly Property DecResp(ByVal Resp() As Byte, ByVal Id As Integer)
+    Public ReadOnly Property DecResp(ByVal Resp() As Byte, ByVal Id As Integer)
         Get
             ' A reply too short for its case skips the failing assignments, so those fields keep
             ' their earlier values.
