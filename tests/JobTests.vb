@@ -83,9 +83,7 @@ Public Class JobTests
                    Ui.Connect()
                    Panel.AttenuationTextBox.Text = ""
                    Ui.Press(Panel.Button5)
-                   Panel.CommandSwitch.Checked = True
-                   Panel.TransmitSwitch.Checked = False
-                   Panel.CommandSwitch.Checked = False
+                   Ui.SetSwitchQuietly(False)
                    Panel.TransmitSwitch.Checked = True
                    Ui.Settle()
                    Assert.Equal("10 02 01 00 00 00", Panel.TextBoxSnd.Text)
@@ -93,9 +91,7 @@ Public Class JobTests
                    Ui.Press(Panel.Button1)
                    Assert.Equal("1", Panel.Data07TextBox.Text)
                    Assert.Equal("30", Panel.Data02TextBox.Text)
-                   Panel.CommandSwitch.Checked = True
-                   Panel.TransmitSwitch.Checked = False
-                   Panel.CommandSwitch.Checked = False
+                   Ui.SetSwitchQuietly(False)
                    Ui.Press(Panel.Button2)
                    Assert.Equal("10 02 00 00 00 00", Panel.TextBoxSnd.Text)
                    Ui.Press(Panel.Button1)

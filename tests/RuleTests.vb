@@ -44,9 +44,7 @@ Public Class RuleTests
                    Assert.Equal("", result)
 
                    Ui.Connect()
-                   Panel.CommandSwitch.Checked = True
-                   Panel.TransmitSwitch.Checked = True
-                   Panel.CommandSwitch.Checked = False
+                   Ui.SetSwitchQuietly(True)
                    Ui.Press(Panel.Button2)
                    Assert.Equal("10 02 01 00 00 00", Panel.TextBoxSnd.Text)
                    Panel.TransmitSwitch.Checked = False

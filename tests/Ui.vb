@@ -1,8 +1,8 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Runs test bodies on one thread with a message loop, as the program's forms and their default
-''' instances live on the thread that made them.
+''' Runs test bodies one after another on one thread, as the program's forms and their default
+''' instances live on the thread that made them; WaitFor and Boxes pump its messages.
 ''' </summary>
 Module Ui
 
@@ -56,6 +56,13 @@ Module Ui
     Sub Press(ByVal b As Button)
         b.PerformClick()
         Settle()
+    End Sub
+
+    ''' <summary>Sets the transmit switch without sending, with Command checked as DecResp does.</summary>
+    Sub SetSwitchQuietly(ByVal isOn As Boolean)
+        Panel().CommandSwitch.Checked = True
+        Panel().TransmitSwitch.Checked = isOn
+        Panel().CommandSwitch.Checked = False
     End Sub
 
     Sub Settle()
