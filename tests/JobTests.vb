@@ -51,9 +51,7 @@ Public Class JobTests
                    Ui.Press(Panel.Button1)
                    Assert.Equal("10 01 00 00 00 00", Panel.TextBoxSnd.Text)
                    Assert.Equal(Lines("10", "00", "00", "19", "30", "10", ""), Panel.TextBoxRes.Text)
-                   Dim fields = {Panel.Data01TextBox, Panel.Data02TextBox, Panel.Data03TextBox, Panel.Data04TextBox, Panel.Data05TextBox,
-                                 Panel.Data06TextBox, Panel.Data07TextBox, Panel.Data08TextBox, Panel.Data09TextBox}
-                   Assert.Equal({"1", "0", "25", "0", "0", "0", "0", "3", "1"}, fields.Select(Function(f) f.Text).ToArray())
+                   Assert.Equal({"1", "0", "25", "0", "0", "0", "0", "3", "1"}, Ui.Fields())
                End Sub)
     End Sub
 

@@ -9,9 +9,7 @@ Public Class RuleTests
                    ' Address 2, 01 2C = 300 hundredths, F6 = -10 deg.C, 5D = class 5 with bits 0, 2, 3.
                    Dim status() As Byte = {&H20, &H1, &H2C, &HF6, &H5D, &H20, &HC0}
                    Assert.Equal(Lines("20", "01", "2C", "F6", "5D", "20", ""), Protocol.DecResp(status, 1))
-                   Dim fields = {Panel.Data01TextBox, Panel.Data02TextBox, Panel.Data03TextBox, Panel.Data04TextBox, Panel.Data05TextBox,
-                                 Panel.Data06TextBox, Panel.Data07TextBox, Panel.Data08TextBox, Panel.Data09TextBox}
-                   Assert.Equal({"2", "3", "-10", "1", "0", "1", "1", "5", "2"}, fields.Select(Function(f) f.Text).ToArray())
+                   Assert.Equal({"2", "3", "-10", "1", "0", "1", "1", "5", "2"}, Ui.Fields())
 
                    status(6) = &HC1
                    Assert.EndsWith(vbNewLine & "False", Protocol.DecResp(status, 1))

@@ -69,6 +69,13 @@ Module Ui
         WaitFor(Function() Not Panel().Timer1.Enabled)
     End Sub
 
+    ''' <summary>The texts of the nine decoded fields, Data01 to Data09.</summary>
+    Function Fields() As String()
+        Dim p = Panel()
+        Return {p.Data01TextBox, p.Data02TextBox, p.Data03TextBox, p.Data04TextBox, p.Data05TextBox,
+                p.Data06TextBox, p.Data07TextBox, p.Data08TextBox, p.Data09TextBox}.Select(Function(f) f.Text).ToArray()
+    End Function
+
     Function Lines(ParamArray ByVal l() As String) As String
         Return Join(l, vbNewLine)
     End Function
