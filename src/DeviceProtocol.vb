@@ -9,7 +9,7 @@ Public Class DeviceProtocol
     Private Cmd = {Buf.cmnd0, Buf.cmnd1, Buf.cmnd2, Buf.cmnd3, Buf.cmnd4, Buf.cmnd5, Buf.cmnd6, _
                    Buf.cmnd7, Buf.cmnd8, Buf.cmnd9, Buf.cmnd10}
 
-    Public Declare Sub Sleep Lib "kernel32" Alias "Sleep" (ByVal dwMilliseconds As Long)
+    Public Declare Sub Sleep Lib "kernel32" Alias "Sleep" (ByVal dwMilliseconds As Integer)
 
     Public Cardat(220) As Byte
     Public Amode As Integer
@@ -89,7 +89,7 @@ Public Class DeviceProtocol
                 DecrStr = Form2.Data01TextBox.Text & "," & Form2.Data02TextBox.Text & "," & Form2.Data03TextBox.Text & "," & _
                         Form2.Data04TextBox.Text & "," & Form2.Data05TextBox.Text & "," & Form2.Data06TextBox.Text & "," & _
                         Form2.Data07TextBox.Text & "," & Form2.Data08TextBox.Text & "," & Form2.Data09TextBox.Text & "," & _
-                        Format(Now, "MM/d/yyyy,hh:mm:ss")
+                        Format(Now, "MM/d/yyyy,HH:mm:ss")
                 WriteLog(DecrStr & vbNewLine)
             End If
 

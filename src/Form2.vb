@@ -142,8 +142,8 @@ Public Class Form2
             AttenuationTextBox.Text = "0"
             AttCmd = Replace(Cmnd(4), "??????", "00 00 00")
         Else
-            ' Attenuation must lie between 0 and 15.5 dB.
-            If CSng(AttenuationTextBox.Text) > 15.5 Or CSng(AttenuationTextBox.Text) < 0 Then
+            ' Attenuation must be a number between 0 and 15.5 dB.
+            If Not IsNumeric(AttenuationTextBox.Text) OrElse CSng(AttenuationTextBox.Text) > 15.5 OrElse CSng(AttenuationTextBox.Text) < 0 Then
                 MsgBox("Specified value is out of range")
                 Exit Sub
             End If
@@ -255,12 +255,24 @@ Public Class Form2
     End Sub
     '-----------Exit-------------------
     Private Sub Button99_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button99.Click
-        ' Timer1 is stopped whether or not the form is hidden.
+        ' Timer1 is stopped whether or not the form is hidden. Hiding also pauses repeating
+        ' (Form2_VisibleChanged).
         If MyDisCon Then
             Me.Hide()
             Form1.Show()
         End If
         Timer1.Enabled = False
+    End Sub
+
+    Private Sub Form2_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+        ' Timer2 stops while the form is hidden and runs again when it is shown.
+        Static Repeating As Boolean
+        If Me.Visible Then
+            Timer2.Enabled = Repeating
+        Else
+            Repeating = Timer2.Enabled
+            Timer2.Enabled = False
+        End If
     End Sub
 
     ''' <summary>

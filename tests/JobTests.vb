@@ -126,10 +126,18 @@ Public Class JobTests
     Sub ExitAndClosingTheControlPanelReturnToForm1()
         Ui.Run(Sub()
                    Ui.Connect()
+                   Panel.RepeatSwitch.Checked = True
+                   Panel.Intvl.Text = "1"
+                   Ui.Press(Panel.Button1)
                    Panel.Button99.PerformClick()
                    Assert.False(Panel.Visible)
                    Assert.True(StartForm.Visible)
+                   ' Nothing is resent while the panel is hidden; repeating goes on when it is back.
+                   Panel.TextBoxSnd.Text = "-"
+                   Ui.WaitFor(Function() Panel.TextBoxSnd.Text <> "-", 1500)
+                   Assert.Equal("-", Panel.TextBoxSnd.Text)
                    Ui.Connect()
+                   Assert.True(Panel.Timer2.Enabled)
                    Panel.Close()
                    Assert.True(StartForm.Visible)
                End Sub)

@@ -78,7 +78,7 @@ Public Class RuleTests
     Sub AttenuationOutsideTheStepsIsRefused()
         Ui.Run(Sub()
                    Ui.Connect()
-                   For Each value In {"16", "-0.5", "3.3"}
+                   For Each value In {"16", "-0.5", "3.3", "abc"}
                        Panel.TextBoxSnd.Text = "-"
                        Panel.AttenuationTextBox.Text = value
                        Assert.Equal({"Specified value is out of range"}, Ui.Boxes(Sub() Panel.Button5.PerformClick()))
