@@ -358,7 +358,7 @@ Public Class Form2
         Return vc
     End Function
 
-    Private Sub TxSw_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TransmitSwitch.CheckedChanged
+    Private Sub TransmitSwitch_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TransmitSwitch.CheckedChanged
         Dim s As String
         If TransmitSwitch.Checked = True Then TransmitSwitch.Text = "Transmit ON"
         If TransmitSwitch.Checked = False Then TransmitSwitch.Text = "Transmit OFF"
@@ -384,7 +384,7 @@ Public Class Form2
 
     End Sub
 
-    Private Sub Rpt_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RepeatSwitch.CheckedChanged
+    Private Sub RepeatSwitch_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RepeatSwitch.CheckedChanged
         If RepeatSwitch.Checked = True Then
             Intvl.Visible = True
             Label14.Visible = True
