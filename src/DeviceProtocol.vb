@@ -2,12 +2,12 @@ Imports BUC_EP001_1.Module1
 Imports BUC_EP001_1.Form1
 Imports BUC_EP001_1.Form2
 Public Class DeviceProtocol
-    Private Buf As My.MySettings = New My.MySettings
+    Private Settings As My.MySettings = New My.MySettings
 
     Private MyCollection() As String
     Public Resp() As Byte
-    Private Cmd = {Buf.cmnd0, Buf.cmnd1, Buf.cmnd2, Buf.cmnd3, Buf.cmnd4, Buf.cmnd5, Buf.cmnd6, _
-                   Buf.cmnd7, Buf.cmnd8, Buf.cmnd9, Buf.cmnd10}
+    Private Cmd = {Settings.cmnd0, Settings.cmnd1, Settings.cmnd2, Settings.cmnd3, Settings.cmnd4, Settings.cmnd5, Settings.cmnd6, _
+                   Settings.cmnd7, Settings.cmnd8, Settings.cmnd9, Settings.cmnd10}
 
     Public Declare Sub Sleep Lib "kernel32" Alias "Sleep" (ByVal dwMilliseconds As Integer)
 

@@ -73,10 +73,10 @@ Public Class Form2
     ''' Turns the interval text in seconds into milliseconds, clamped to 1..3600 seconds. For
     ''' example, "90" gives 90000, "0" gives 1000 and "5000" gives 3600000.
     ''' </summary>
-    Private Function CorrectIntvl(ByRef sender As String) As Integer
+    Private Function CorrectIntvl(ByRef IntervalText As String) As Integer
         On Error Resume Next
         Dim n As Integer
-        n = CInt(sender)
+        n = CInt(IntervalText)
         If Err.Number = 0 Then
             If n <= 1 Then n = 1
             If n >= 3600 Then n = 3600
@@ -84,7 +84,7 @@ Public Class Form2
             Exit Function
         Else
             MsgBox("Correct interval value(sec) from 1 to 3600")
-            sender = "1"
+            IntervalText = "1"
             Return 1000
         End If
     End Function
