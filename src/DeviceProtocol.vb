@@ -96,10 +96,9 @@ Public Class DeviceProtocol
                 Dim i As Integer
                 Dim Arr() As String
 
-                i = 1
                 ' The last slot is kept for the checksum result: empty if it matches the final
                 ' byte, otherwise "False".
-                ReDim Arr(Resp.GetLength(0) - i)
+                ReDim Arr(Resp.GetLength(0) - 1)
                 For i = 0 To UBound(Arr) - 1
                     ' Adding 256 forces three hex digits, so Mid keeps two with a leading zero,
                     ' e.g. byte 10 gives 266 = "10A" and then "0A".
